@@ -155,7 +155,7 @@ Public Class CharSelect
                 End Try
 
                 Try
-                    CObj(Form1.rover).Characters.Unload("rover")
+                    _agent.Characters.Unload("rover")
                 Catch
                 End Try
             End If

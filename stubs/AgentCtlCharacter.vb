@@ -6,10 +6,10 @@ Public Class AgentCtlCharacter
 
     Private Const Signature As UInteger = &HABCDABC3UI
 
-    Private ReadOnly _name As String
-    Private ReadOnly _description As String
-    Private ReadOnly _originalWidth As Short
-    Private ReadOnly _originalHeight As Short
+    Public ReadOnly Property Name As String Implements IAgentCtlCharacterEx.Name
+    Public ReadOnly Property Description As String Implements IAgentCtlCharacterEx.Description
+    Public ReadOnly Property OriginalWidth As Short Implements IAgentCtlCharacterEx.OriginalWidth
+    Public ReadOnly Property OriginalHeight As Short Implements IAgentCtlCharacterEx.OriginalHeight
     Private _width As Short
     Private _height As Short
     Private _visible As Boolean
@@ -34,17 +34,17 @@ Public Class AgentCtlCharacter
             Dim localizedInfoOffset As UInteger = reader.ReadUInt32()
             reader.ReadUInt32() ' localized info size
             reader.ReadBytes(16) ' GUID
-            _originalWidth = CShort(reader.ReadUInt16())
-            _originalHeight = CShort(reader.ReadUInt16())
+            OriginalWidth = CShort(reader.ReadUInt16())
+            OriginalHeight = CShort(reader.ReadUInt16())
 
             reader.BaseStream.Position = localizedInfoOffset
             reader.ReadUInt16() ' language count
             reader.ReadUInt16() ' LANGID
-            _name = ReadString(reader)
-            _description = ReadString(reader)
+            Name = ReadString(reader)
+            Description = ReadString(reader)
         End Using
-        _width = _originalWidth
-        _height = _originalHeight
+        _width = OriginalWidth
+        _height = OriginalHeight
     End Sub
 
     ' A STRING is a count of UTF-16 characters, then those characters and a NUL when the count is not 0.
@@ -61,30 +61,6 @@ Public Class AgentCtlCharacter
     Private Sub Report(action As String)
         Console.WriteLine("Agent: " & ID & " " & action)
     End Sub
-
-    Public ReadOnly Property Name As String Implements IAgentCtlCharacterEx.Name
-        Get
-            Return _name
-        End Get
-    End Property
-
-    Public ReadOnly Property Description As String Implements IAgentCtlCharacterEx.Description
-        Get
-            Return _description
-        End Get
-    End Property
-
-    Public ReadOnly Property OriginalWidth As Short Implements IAgentCtlCharacterEx.OriginalWidth
-        Get
-            Return _originalWidth
-        End Get
-    End Property
-
-    Public ReadOnly Property OriginalHeight As Short Implements IAgentCtlCharacterEx.OriginalHeight
-        Get
-            Return _originalHeight
-        End Get
-    End Property
 
     Public Property Width As Short Implements IAgentCtlCharacterEx.Width
         Get

@@ -5,11 +5,11 @@ Public Class RuntimeCheck
 
     End Sub
 
-    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles AgentDetectLabel.Click
+    Private Sub AgentDetectLabel_Click(sender As Object, e As EventArgs) Handles AgentDetectLabel.Click
 
     End Sub
 
-    Private Sub Label3_Click(sender As Object, e As EventArgs) Handles MASHDetectLabel.Click
+    Private Sub MASHDetectLabel_Click(sender As Object, e As EventArgs) Handles MASHDetectLabel.Click
 
     End Sub
 
@@ -19,10 +19,10 @@ Public Class RuntimeCheck
         boldFont = New Font(AgentDetectLabel.Font, FontStyle.Bold)
 
         'Check for the Microsoft Agent runtime.
-        Dim squish As String = "C:\WINDOWS\MSAGENT"
+        Dim agentFolder As String = "C:\WINDOWS\MSAGENT"
         ' Directory.Exists returns False rather than throwing on a missing or unreadable path, so
         ' a denied check reads as NOT installed.
-        Dim dirfound As Boolean = IO.Directory.Exists(squish)
+        Dim dirfound As Boolean = IO.Directory.Exists(agentFolder)
 
         If dirfound = True Then
             AgentDetectLabel.Font = boldFont
@@ -32,10 +32,10 @@ Public Class RuntimeCheck
         End If
 
         'Check for MASH
-        Dim squish64 = "C:\Program Files (x86)\BellCraft.com\MASH"
-        Dim squish32 = "C:\Program Files\BellCraft.com\MASH"
+        Dim programFilesX86Path = "C:\Program Files (x86)\BellCraft.com\MASH"
+        Dim programFilesPath = "C:\Program Files\BellCraft.com\MASH"
         ' Either location counts; 64-bit Windows keeps 32-bit programs under Program Files (x86).
-        Dim direxists As Boolean = (IO.Directory.Exists(squish64) = True OrElse IO.Directory.Exists(squish32) = True)
+        Dim direxists As Boolean = (IO.Directory.Exists(programFilesX86Path) = True OrElse IO.Directory.Exists(programFilesPath) = True)
 
         If direxists = True Then
             MASHDetectLabel.Font = boldFont
@@ -45,11 +45,11 @@ Public Class RuntimeCheck
         End If
 
         'Check for Sam engine
-        squish64 = "C:\Program Files (x86)\Common Files\Microsoft Shared\SpeechEngines\TTS\sam.vce"
-        squish32 = "C:\Program Files\Common Files\Microsoft Shared\SpeechEngines\TTS\sam.vce"
+        programFilesX86Path = "C:\Program Files (x86)\Common Files\Microsoft Shared\SpeechEngines\TTS\sam.vce"
+        programFilesPath = "C:\Program Files\Common Files\Microsoft Shared\SpeechEngines\TTS\sam.vce"
         ' The same two variables now hold file paths, checked with File.Exists instead of
         ' Directory.Exists.
-        Dim filexists As Boolean = (IO.File.Exists(squish64) = True OrElse IO.File.Exists(squish32) = True)
+        Dim filexists As Boolean = (IO.File.Exists(programFilesX86Path) = True OrElse IO.File.Exists(programFilesPath) = True)
 
         If filexists = True Then
             SamDetectLabel.Font = boldFont
@@ -59,9 +59,9 @@ Public Class RuntimeCheck
         End If
 
         'Check for Rover.ACS
-        Dim squishRover As String = "C:\WINDOWS\MSAGENT\CHARS\ROVER.ACS"
+        Dim roverAcsPath As String = "C:\WINDOWS\MSAGENT\CHARS\ROVER.ACS"
         ' This runs regardless of the Agent folder result, so each is reported on its own.
-        Dim fileexists As Boolean = IO.File.Exists(squishRover)
+        Dim fileexists As Boolean = IO.File.Exists(roverAcsPath)
 
         If fileexists = True Then
             RoverCheckLabel.Font = boldFont

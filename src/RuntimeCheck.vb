@@ -22,9 +22,7 @@ Public Class RuntimeCheck
         Dim agentFolder As String = "C:\WINDOWS\MSAGENT"
         ' Directory.Exists returns False rather than throwing on a missing or unreadable path, so
         ' a denied check reads as NOT installed.
-        Dim dirfound As Boolean = IO.Directory.Exists(agentFolder)
-
-        If dirfound = True Then
+        If IO.Directory.Exists(agentFolder) Then
             AgentDetectLabel.Font = boldFont
             AgentDetectLabel.Text = "Microsoft Agent 2.0 is installed."
         Else AgentDetectLabel.Font = boldFont
@@ -35,9 +33,7 @@ Public Class RuntimeCheck
         Dim programFilesX86Path = "C:\Program Files (x86)\BellCraft.com\MASH"
         Dim programFilesPath = "C:\Program Files\BellCraft.com\MASH"
         ' Either location counts; 64-bit Windows keeps 32-bit programs under Program Files (x86).
-        Dim direxists As Boolean = (IO.Directory.Exists(programFilesX86Path) = True OrElse IO.Directory.Exists(programFilesPath) = True)
-
-        If direxists = True Then
+        If IO.Directory.Exists(programFilesX86Path) OrElse IO.Directory.Exists(programFilesPath) Then
             MASHDetectLabel.Font = boldFont
             MASHDetectLabel.Text = "MASH is installed."
         Else MASHDetectLabel.Font = boldFont
@@ -49,9 +45,7 @@ Public Class RuntimeCheck
         programFilesPath = "C:\Program Files\Common Files\Microsoft Shared\SpeechEngines\TTS\sam.vce"
         ' The same two variables now hold file paths, checked with File.Exists instead of
         ' Directory.Exists.
-        Dim filexists As Boolean = (IO.File.Exists(programFilesX86Path) = True OrElse IO.File.Exists(programFilesPath) = True)
-
-        If filexists = True Then
+        If IO.File.Exists(programFilesX86Path) OrElse IO.File.Exists(programFilesPath) Then
             SamDetectLabel.Font = boldFont
             SamDetectLabel.Text = "The Sam TTS Engine is installed."
         Else SamDetectLabel.Font = boldFont
@@ -61,9 +55,7 @@ Public Class RuntimeCheck
         'Check for Rover.ACS
         Dim roverAcsPath As String = "C:\WINDOWS\MSAGENT\CHARS\ROVER.ACS"
         ' This runs regardless of the Agent folder result, so each is reported on its own.
-        Dim fileexists As Boolean = IO.File.Exists(roverAcsPath)
-
-        If fileexists = True Then
+        If IO.File.Exists(roverAcsPath) Then
             RoverCheckLabel.Font = boldFont
             RoverCheckLabel.Text = "rover.acs is installed."
         Else RoverCheckLabel.Font = boldFont

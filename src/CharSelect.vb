@@ -18,8 +18,8 @@ Public Class CharSelect
 
         Dim winChars As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Windows), "MSAgent\Chars")
         If Directory.Exists(winChars) Then
-            For Each dir As String In Directory.GetFiles(winChars, "*.acs")
-                lstChars.Items.Add(Path.GetFileNameWithoutExtension(dir))
+            For Each acsFile As String In Directory.GetFiles(winChars, "*.acs")
+                lstChars.Items.Add(Path.GetFileNameWithoutExtension(acsFile))
             Next
         Else
             MessageBox.Show("Character folder not found: " & winChars, "MS Agent", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -60,9 +60,6 @@ Public Class CharSelect
             previewChar = _agent.Characters("PreviewChar")
             Dim panelLocationOnScreen As Point = AgentPreviewPanel.PointToScreen(Point.Empty)
 
-            Dim locationStartX As Integer = panelLocationOnScreen.X
-            Dim locationStartY As Integer = panelLocationOnScreen.Y
-
             Dim originalCharWidth As Integer = previewChar.OriginalWidth
             Dim originalCharHeight As Integer = previewChar.OriginalHeight
 
@@ -73,8 +70,8 @@ Public Class CharSelect
             ' 200x300 gives ratios 0.84 and 0.833, so the smaller one is used and the result is
             ' 167x250.
             If originalCharWidth > maxPreviewWidth OrElse originalCharHeight > maxPreviewHeight Then
-                Dim widthRatio As Double = CDbl(maxPreviewWidth) / originalCharWidth
-                Dim heightRatio As Double = CDbl(maxPreviewHeight) / originalCharHeight
+                Dim widthRatio As Double = maxPreviewWidth / originalCharWidth
+                Dim heightRatio As Double = maxPreviewHeight / originalCharHeight
                 Dim scaleFactor As Double = Math.Min(widthRatio, heightRatio)
 
                 Dim scaledWidth As Integer = CInt(originalCharWidth * scaleFactor)
@@ -92,7 +89,7 @@ Public Class CharSelect
 
             ' The character draws in its own window, so it is placed at the panel's screen
             ' position, not its client position.
-            previewChar.MoveTo(CShort(locationStartX), CShort(locationStartY), 0)
+            previewChar.MoveTo(CShort(panelLocationOnScreen.X), CShort(panelLocationOnScreen.Y), 0)
 
             previewChar.Show(True)
 
@@ -134,10 +131,6 @@ Public Class CharSelect
             Me.Close()
             Return
         End If
-
-        My.Settings.AcsName = lstChars.Text
-        Dim winChars As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Windows), "MSAgent\Chars")
-        Dim fullPath As String = IO.Path.Combine(winChars, selectedCharName & ".acs")
 
         ' The saved name carries the ".acs" extension.
         My.Settings.AcsName = lstChars.Text & ".acs"

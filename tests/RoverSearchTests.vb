@@ -1,6 +1,6 @@
 Imports AgentObjects
 
-Public Class JobTests
+Public Class RoverSearchTests
     Inherits ProgramTest
 
     Private Function OpenCharSelect() As CharSelect
